@@ -5,6 +5,7 @@ Imports System.IO
 Module MainModule 
 
     Friend AppSecurity As RalnonorService.IRalnonorServiceAppSecurity
+    Friend ConnectionString As String
 
     Friend Function get_backup(ByVal Address As String, ByVal outPut_Address As String, ByVal ChangePass As Byte) As Boolean
         Try

@@ -23,7 +23,7 @@ Namespace RalnonorService
         ''' CheckMyAvaliblty below.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/CheckAvaliblty", ReplyAction:="http://tempuri.org/IRalnonorService/CheckAvalibltyResponse")>  _
-        Function CheckAvaliblty(ByVal request As appControler.RalnonorService.CheckAvalibltyRequest) As appControler.RalnonorService.CheckAvalibltyResponse
+        Function CheckAvaliblty(ByVal request As Global.appControler.RalnonorService.CheckAvalibltyRequest) As Global.appControler.RalnonorService.CheckAvalibltyResponse
         
         ''' <summary>
         ''' This method carries the same Action and ReplyAction as CheckAvaliblty, so WCF loads the
@@ -32,7 +32,7 @@ Namespace RalnonorService
         ''' and Async pair below follows this rule.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/CheckAvaliblty", ReplyAction:="http://tempuri.org/IRalnonorService/CheckAvalibltyResponse")>  _
-        Function CheckAvalibltyAsync(ByVal request As appControler.RalnonorService.CheckAvalibltyRequest) As System.Threading.Tasks.Task(Of appControler.RalnonorService.CheckAvalibltyResponse)
+        Function CheckAvalibltyAsync(ByVal request As Global.appControler.RalnonorService.CheckAvalibltyRequest) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.CheckAvalibltyResponse)
         
         ''' <summary>
         ''' This call, like CheckUpdate, SendMessage and the other Properties calls, passes a single
@@ -50,106 +50,106 @@ Namespace RalnonorService
         ''' so the caller can branch on a specific member instead of a plain success flag.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/RegisterPeople", ReplyAction:="http://tempuri.org/IRalnonorService/RegisterPeopleResponse")>  _
-        Function RegisterPeople(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal People As appControler.RalnonorService.IRalnonorServicePeople) As appControler.RalnonorService.IRalnonorServicePepoleRegistrationAnswer
+        Function RegisterPeople(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal People As Global.appControler.RalnonorService.IRalnonorServicePeople) As Global.appControler.RalnonorService.IRalnonorServicePepoleRegistrationAnswer
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/RegisterPeople", ReplyAction:="http://tempuri.org/IRalnonorService/RegisterPeopleResponse")>  _
-        Function RegisterPeopleAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal People As appControler.RalnonorService.IRalnonorServicePeople) As System.Threading.Tasks.Task(Of appControler.RalnonorService.IRalnonorServicePepoleRegistrationAnswer)
+        Function RegisterPeopleAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal People As Global.appControler.RalnonorService.IRalnonorServicePeople) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.IRalnonorServicePepoleRegistrationAnswer)
         
         ''' <summary>
         ''' RegisterMe and ChangeMySystem take the same VerifyCode and SystemName pair and return
         ''' only a Boolean, so a False result carries no reason.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/RegisterMe", ReplyAction:="http://tempuri.org/IRalnonorService/RegisterMeResponse")>  _
-        Function RegisterMe(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal VerifyCode As String, ByVal SystemName As String) As Boolean
+        Function RegisterMe(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal VerifyCode As String, ByVal SystemName As String) As Boolean
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/RegisterMe", ReplyAction:="http://tempuri.org/IRalnonorService/RegisterMeResponse")>  _
-        Function RegisterMeAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal VerifyCode As String, ByVal SystemName As String) As System.Threading.Tasks.Task(Of Boolean)
+        Function RegisterMeAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal VerifyCode As String, ByVal SystemName As String) As System.Threading.Tasks.Task(Of Boolean)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/ExpireDuration", ReplyAction:="http://tempuri.org/IRalnonorService/ExpireDurationResponse")>  _
-        Function ExpireDuration(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As Integer
+        Function ExpireDuration(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As Integer
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/ExpireDuration", ReplyAction:="http://tempuri.org/IRalnonorService/ExpireDurationResponse")>  _
-        Function ExpireDurationAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of Integer)
+        Function ExpireDurationAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of Integer)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetSystemName", ReplyAction:="http://tempuri.org/IRalnonorService/GetSystemNameResponse")>  _
-        Function GetSystemName(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As String
+        Function GetSystemName(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As String
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetSystemName", ReplyAction:="http://tempuri.org/IRalnonorService/GetSystemNameResponse")>  _
-        Function GetSystemNameAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of String)
+        Function GetSystemNameAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of String)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetListOfSystems", ReplyAction:="http://tempuri.org/IRalnonorService/GetListOfSystemsResponse")>  _
-        Function GetListOfSystems(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As String
+        Function GetListOfSystems(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As String
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetListOfSystems", ReplyAction:="http://tempuri.org/IRalnonorService/GetListOfSystemsResponse")>  _
-        Function GetListOfSystemsAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of String)
+        Function GetListOfSystemsAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of String)
         
         ''' <summary>
         ''' A Sub with a ReplyAction is still request-reply, not one-way. The caller waits for the
         ''' empty reply, and a fault from the service is raised here as an exception.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/ChangeMySystemRequest", ReplyAction:="http://tempuri.org/IRalnonorService/ChangeMySystemRequestResponse")>  _
-        Sub ChangeMySystemRequest(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity)
+        Sub ChangeMySystemRequest(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity)
         
         ''' <summary>
         ''' This returns a plain Task because there is no value to return. Awaiting it still
         ''' surfaces a service fault.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/ChangeMySystemRequest", ReplyAction:="http://tempuri.org/IRalnonorService/ChangeMySystemRequestResponse")>  _
-        Function ChangeMySystemRequestAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task
+        Function ChangeMySystemRequestAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/ChangeMySystem", ReplyAction:="http://tempuri.org/IRalnonorService/ChangeMySystemResponse")>  _
-        Function ChangeMySystem(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal VerifyCode As String, ByVal SystemName As String) As Boolean
+        Function ChangeMySystem(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal VerifyCode As String, ByVal SystemName As String) As Boolean
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/ChangeMySystem", ReplyAction:="http://tempuri.org/IRalnonorService/ChangeMySystemResponse")>  _
-        Function ChangeMySystemAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal VerifyCode As String, ByVal SystemName As String) As System.Threading.Tasks.Task(Of Boolean)
+        Function ChangeMySystemAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal VerifyCode As String, ByVal SystemName As String) As System.Threading.Tasks.Task(Of Boolean)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetStartDate", ReplyAction:="http://tempuri.org/IRalnonorService/GetStartDateResponse")>  _
-        Function GetStartDate(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As Date
+        Function GetStartDate(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As Date
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetStartDate", ReplyAction:="http://tempuri.org/IRalnonorService/GetStartDateResponse")>  _
-        Function GetStartDateAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of Date)
+        Function GetStartDateAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of Date)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetExpireDate", ReplyAction:="http://tempuri.org/IRalnonorService/GetExpireDateResponse")>  _
-        Function GetExpireDate(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As Date
+        Function GetExpireDate(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As Date
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetExpireDate", ReplyAction:="http://tempuri.org/IRalnonorService/GetExpireDateResponse")>  _
-        Function GetExpireDateAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of Date)
+        Function GetExpireDateAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of Date)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/NewSystemRegistration", ReplyAction:="http://tempuri.org/IRalnonorService/NewSystemRegistrationResponse")>  _
-        Function NewSystemRegistration(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As Boolean
+        Function NewSystemRegistration(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As Boolean
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/NewSystemRegistration", ReplyAction:="http://tempuri.org/IRalnonorService/NewSystemRegistrationResponse")>  _
-        Function NewSystemRegistrationAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of Boolean)
+        Function NewSystemRegistrationAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of Boolean)
         
         ''' <summary>
         ''' This has the same request-reply shape as ChangeMySystemRequest. It returns nothing but
         ''' still waits for the reply.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/VerifyCodeResend", ReplyAction:="http://tempuri.org/IRalnonorService/VerifyCodeResendResponse")>  _
-        Sub VerifyCodeResend(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity)
+        Sub VerifyCodeResend(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/VerifyCodeResend", ReplyAction:="http://tempuri.org/IRalnonorService/VerifyCodeResendResponse")>  _
-        Function VerifyCodeResendAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task
+        Function VerifyCodeResendAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task
         
         ''' <summary>
         ''' This is also request-reply despite being a Sub, so a failure on the service side reaches
         ''' the caller as an exception.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/ChangeSystemVerifyCodeResend", ReplyAction:="http://tempuri.org/IRalnonorService/ChangeSystemVerifyCodeResendResponse")>  _
-        Sub ChangeSystemVerifyCodeResend(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity)
+        Sub ChangeSystemVerifyCodeResend(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/ChangeSystemVerifyCodeResend", ReplyAction:="http://tempuri.org/IRalnonorService/ChangeSystemVerifyCodeResendResponse")>  _
-        Function ChangeSystemVerifyCodeResendAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task
+        Function ChangeSystemVerifyCodeResendAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task
         
         ''' <summary>
         ''' CheckForUpdate uses a request wrapper type, while CheckUpdate below takes a bare String.
         ''' They are separate operations with separate Actions, not two forms of one call.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/CheckForUpdate", ReplyAction:="http://tempuri.org/IRalnonorService/CheckForUpdateResponse")>  _
-        Function CheckForUpdate(ByVal request As appControler.RalnonorService.CheckForUpdateRequest) As appControler.RalnonorService.CheckForUpdateResponse
+        Function CheckForUpdate(ByVal request As Global.appControler.RalnonorService.CheckForUpdateRequest) As Global.appControler.RalnonorService.CheckForUpdateResponse
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/CheckForUpdate", ReplyAction:="http://tempuri.org/IRalnonorService/CheckForUpdateResponse")>  _
-        Function CheckForUpdateAsync(ByVal request As appControler.RalnonorService.CheckForUpdateRequest) As System.Threading.Tasks.Task(Of appControler.RalnonorService.CheckForUpdateResponse)
+        Function CheckForUpdateAsync(ByVal request As Global.appControler.RalnonorService.CheckForUpdateRequest) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.CheckForUpdateResponse)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/CheckUpdate", ReplyAction:="http://tempuri.org/IRalnonorService/CheckUpdateResponse")>  _
         Function CheckUpdate(ByVal Properties As String) As String
@@ -158,60 +158,60 @@ Namespace RalnonorService
         Function CheckUpdateAsync(ByVal Properties As String) As System.Threading.Tasks.Task(Of String)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetSupportInfo", ReplyAction:="http://tempuri.org/IRalnonorService/GetSupportInfoResponse")>  _
-        Function GetSupportInfo(ByVal request As appControler.RalnonorService.GetSupportInfoRequest) As appControler.RalnonorService.GetSupportInfoResponse
+        Function GetSupportInfo(ByVal request As Global.appControler.RalnonorService.GetSupportInfoRequest) As Global.appControler.RalnonorService.GetSupportInfoResponse
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetSupportInfo", ReplyAction:="http://tempuri.org/IRalnonorService/GetSupportInfoResponse")>  _
-        Function GetSupportInfoAsync(ByVal request As appControler.RalnonorService.GetSupportInfoRequest) As System.Threading.Tasks.Task(Of appControler.RalnonorService.GetSupportInfoResponse)
+        Function GetSupportInfoAsync(ByVal request As Global.appControler.RalnonorService.GetSupportInfoRequest) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.GetSupportInfoResponse)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/StartNewTopic", ReplyAction:="http://tempuri.org/IRalnonorService/StartNewTopicResponse")>  _
-        Function StartNewTopic(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal NewTopic As appControler.RalnonorService.IRalnonorServiceTopic) As Boolean
+        Function StartNewTopic(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal NewTopic As Global.appControler.RalnonorService.IRalnonorServiceTopic) As Boolean
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/StartNewTopic", ReplyAction:="http://tempuri.org/IRalnonorService/StartNewTopicResponse")>  _
-        Function StartNewTopicAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal NewTopic As appControler.RalnonorService.IRalnonorServiceTopic) As System.Threading.Tasks.Task(Of Boolean)
+        Function StartNewTopicAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal NewTopic As Global.appControler.RalnonorService.IRalnonorServiceTopic) As System.Threading.Tasks.Task(Of Boolean)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/AnswerToTopic", ReplyAction:="http://tempuri.org/IRalnonorService/AnswerToTopicResponse")>  _
-        Function AnswerToTopic(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal NewMessage As appControler.RalnonorService.IRalnonorServiceMessage) As Boolean
+        Function AnswerToTopic(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal NewMessage As Global.appControler.RalnonorService.IRalnonorServiceMessage) As Boolean
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/AnswerToTopic", ReplyAction:="http://tempuri.org/IRalnonorService/AnswerToTopicResponse")>  _
-        Function AnswerToTopicAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal NewMessage As appControler.RalnonorService.IRalnonorServiceMessage) As System.Threading.Tasks.Task(Of Boolean)
+        Function AnswerToTopicAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal NewMessage As Global.appControler.RalnonorService.IRalnonorServiceMessage) As System.Threading.Tasks.Task(Of Boolean)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/DeleteTopic", ReplyAction:="http://tempuri.org/IRalnonorService/DeleteTopicResponse")>  _
-        Function DeleteTopic(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal TopicId As String) As Boolean
+        Function DeleteTopic(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal TopicId As String) As Boolean
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/DeleteTopic", ReplyAction:="http://tempuri.org/IRalnonorService/DeleteTopicResponse")>  _
-        Function DeleteTopicAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal TopicId As String) As System.Threading.Tasks.Task(Of Boolean)
+        Function DeleteTopicAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal TopicId As String) As System.Threading.Tasks.Task(Of Boolean)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/RegisterAsTrial", ReplyAction:="http://tempuri.org/IRalnonorService/RegisterAsTrialResponse")>  _
-        Function RegisterAsTrial(ByVal request As appControler.RalnonorService.RegisterAsTrialRequest) As appControler.RalnonorService.RegisterAsTrialResponse
+        Function RegisterAsTrial(ByVal request As Global.appControler.RalnonorService.RegisterAsTrialRequest) As Global.appControler.RalnonorService.RegisterAsTrialResponse
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/RegisterAsTrial", ReplyAction:="http://tempuri.org/IRalnonorService/RegisterAsTrialResponse")>  _
-        Function RegisterAsTrialAsync(ByVal request As appControler.RalnonorService.RegisterAsTrialRequest) As System.Threading.Tasks.Task(Of appControler.RalnonorService.RegisterAsTrialResponse)
+        Function RegisterAsTrialAsync(ByVal request As Global.appControler.RalnonorService.RegisterAsTrialRequest) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.RegisterAsTrialResponse)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/SendSMS", ReplyAction:="http://tempuri.org/IRalnonorService/SendSMSResponse")>  _
-        Function SendSMS(ByVal request As appControler.RalnonorService.SendSMSRequest) As appControler.RalnonorService.SendSMSResponse
+        Function SendSMS(ByVal request As Global.appControler.RalnonorService.SendSMSRequest) As Global.appControler.RalnonorService.SendSMSResponse
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/SendSMS", ReplyAction:="http://tempuri.org/IRalnonorService/SendSMSResponse")>  _
-        Function SendSMSAsync(ByVal request As appControler.RalnonorService.SendSMSRequest) As System.Threading.Tasks.Task(Of appControler.RalnonorService.SendSMSResponse)
+        Function SendSMSAsync(ByVal request As Global.appControler.RalnonorService.SendSMSRequest) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.SendSMSResponse)
         
         ''' <summary>
         ''' SMSCredit returns a Double, so the balance may carry a fraction, and exact equality
         ''' tests on it can miss.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/SMSCredit", ReplyAction:="http://tempuri.org/IRalnonorService/SMSCreditResponse")>  _
-        Function SMSCredit(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal Username As String, ByVal Password As String) As Double
+        Function SMSCredit(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal Username As String, ByVal Password As String) As Double
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/SMSCredit", ReplyAction:="http://tempuri.org/IRalnonorService/SMSCreditResponse")>  _
-        Function SMSCreditAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal Username As String, ByVal Password As String) As System.Threading.Tasks.Task(Of Double)
+        Function SMSCreditAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal Username As String, ByVal Password As String) As System.Threading.Tasks.Task(Of Double)
         
         ''' <summary>
         ''' GetDelivery takes only the Long RecId and no security object. The reply is a single
         ''' IRalnonorServiceSMSDeliveryStatus member rather than a wrapper.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetDelivery", ReplyAction:="http://tempuri.org/IRalnonorService/GetDeliveryResponse")>  _
-        Function GetDelivery(ByVal RecId As Long) As appControler.RalnonorService.IRalnonorServiceSMSDeliveryStatus
+        Function GetDelivery(ByVal RecId As Long) As Global.appControler.RalnonorService.IRalnonorServiceSMSDeliveryStatus
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetDelivery", ReplyAction:="http://tempuri.org/IRalnonorService/GetDeliveryResponse")>  _
-        Function GetDeliveryAsync(ByVal RecId As Long) As System.Threading.Tasks.Task(Of appControler.RalnonorService.IRalnonorServiceSMSDeliveryStatus)
+        Function GetDeliveryAsync(ByVal RecId As Long) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.IRalnonorServiceSMSDeliveryStatus)
         
         ''' <summary>
         ''' Unlike most other calls, SecurityProperty is a String here, not an
@@ -256,10 +256,10 @@ Namespace RalnonorService
         Function CheckForReceivedMessagesAsync(ByVal Properties As String) As System.Threading.Tasks.Task(Of String)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/RecoverMyPassword", ReplyAction:="http://tempuri.org/IRalnonorService/RecoverMyPasswordResponse")>  _
-        Function RecoverMyPassword(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal Mobile As String, ByVal Email As String, ByVal Password As String) As Boolean
+        Function RecoverMyPassword(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal Mobile As String, ByVal Email As String, ByVal Password As String) As Boolean
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/RecoverMyPassword", ReplyAction:="http://tempuri.org/IRalnonorService/RecoverMyPasswordResponse")>  _
-        Function RecoverMyPasswordAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal Mobile As String, ByVal Email As String, ByVal Password As String) As System.Threading.Tasks.Task(Of Boolean)
+        Function RecoverMyPasswordAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal Mobile As String, ByVal Email As String, ByVal Password As String) As System.Threading.Tasks.Task(Of Boolean)
         
         ''' <summary>
         ''' ReceiptAmount is sent as a String while ReceiptDate is a Date, so the amount's format is
@@ -267,38 +267,38 @@ Namespace RalnonorService
         ''' the enums in this file.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/ReceiptRegistration", ReplyAction:="http://tempuri.org/IRalnonorService/ReceiptRegistrationResponse")>  _
-        Function ReceiptRegistration(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal ReceiptAmount As String, ByVal ReceiptCode As String, ByVal ReceiptDate As Date, ByVal Details As String) As String
+        Function ReceiptRegistration(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal ReceiptAmount As String, ByVal ReceiptCode As String, ByVal ReceiptDate As Date, ByVal Details As String) As String
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/ReceiptRegistration", ReplyAction:="http://tempuri.org/IRalnonorService/ReceiptRegistrationResponse")>  _
-        Function ReceiptRegistrationAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal ReceiptAmount As String, ByVal ReceiptCode As String, ByVal ReceiptDate As Date, ByVal Details As String) As System.Threading.Tasks.Task(Of String)
+        Function ReceiptRegistrationAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal ReceiptAmount As String, ByVal ReceiptCode As String, ByVal ReceiptDate As Date, ByVal Details As String) As System.Threading.Tasks.Task(Of String)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetPeopleInfo", ReplyAction:="http://tempuri.org/IRalnonorService/GetPeopleInfoResponse")>  _
-        Function GetPeopleInfo(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As appControler.RalnonorService.IRalnonorServicePeople
+        Function GetPeopleInfo(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As Global.appControler.RalnonorService.IRalnonorServicePeople
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetPeopleInfo", ReplyAction:="http://tempuri.org/IRalnonorService/GetPeopleInfoResponse")>  _
-        Function GetPeopleInfoAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of appControler.RalnonorService.IRalnonorServicePeople)
+        Function GetPeopleInfoAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.IRalnonorServicePeople)
         
         ''' <summary>
         ''' The reply is a whole System.Data.DataSet. Its tables and columns come from the service,
         ''' so this contract does not fix their names or types.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetLearningSMSs", ReplyAction:="http://tempuri.org/IRalnonorService/GetLearningSMSsResponse")>  _
-        Function GetLearningSMSs(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Data.DataSet
+        Function GetLearningSMSs(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Data.DataSet
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetLearningSMSs", ReplyAction:="http://tempuri.org/IRalnonorService/GetLearningSMSsResponse")>  _
-        Function GetLearningSMSsAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of System.Data.DataSet)
+        Function GetLearningSMSsAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of System.Data.DataSet)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetCalanderInfo", ReplyAction:="http://tempuri.org/IRalnonorService/GetCalanderInfoResponse")>  _
-        Function GetCalanderInfo(ByVal request As appControler.RalnonorService.GetCalanderInfoRequest) As appControler.RalnonorService.GetCalanderInfoResponse
+        Function GetCalanderInfo(ByVal request As Global.appControler.RalnonorService.GetCalanderInfoRequest) As Global.appControler.RalnonorService.GetCalanderInfoResponse
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetCalanderInfo", ReplyAction:="http://tempuri.org/IRalnonorService/GetCalanderInfoResponse")>  _
-        Function GetCalanderInfoAsync(ByVal request As appControler.RalnonorService.GetCalanderInfoRequest) As System.Threading.Tasks.Task(Of appControler.RalnonorService.GetCalanderInfoResponse)
+        Function GetCalanderInfoAsync(ByVal request As Global.appControler.RalnonorService.GetCalanderInfoRequest) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.GetCalanderInfoResponse)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/MakeSerials", ReplyAction:="http://tempuri.org/IRalnonorService/MakeSerialsResponse")>  _
-        Function MakeSerials(ByVal request As appControler.RalnonorService.MakeSerialsRequest) As appControler.RalnonorService.MakeSerialsResponse
+        Function MakeSerials(ByVal request As Global.appControler.RalnonorService.MakeSerialsRequest) As Global.appControler.RalnonorService.MakeSerialsResponse
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/MakeSerials", ReplyAction:="http://tempuri.org/IRalnonorService/MakeSerialsResponse")>  _
-        Function MakeSerialsAsync(ByVal request As appControler.RalnonorService.MakeSerialsRequest) As System.Threading.Tasks.Task(Of appControler.RalnonorService.MakeSerialsResponse)
+        Function MakeSerialsAsync(ByVal request As Global.appControler.RalnonorService.MakeSerialsRequest) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.MakeSerialsResponse)
         
         ''' <summary>
         ''' The lowercase first letter of isAppNameAvalible and getSMSnumbers is part of their
@@ -306,34 +306,34 @@ Namespace RalnonorService
         ''' string breaks dispatch.
         ''' </summary>
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/isAppNameAvalible", ReplyAction:="http://tempuri.org/IRalnonorService/isAppNameAvalibleResponse")>  _
-        Function isAppNameAvalible(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal appName As String) As Boolean
+        Function isAppNameAvalible(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal appName As String) As Boolean
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/isAppNameAvalible", ReplyAction:="http://tempuri.org/IRalnonorService/isAppNameAvalibleResponse")>  _
-        Function isAppNameAvalibleAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal appName As String) As System.Threading.Tasks.Task(Of Boolean)
+        Function isAppNameAvalibleAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity, ByVal appName As String) As System.Threading.Tasks.Task(Of Boolean)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/getSMSnumbers", ReplyAction:="http://tempuri.org/IRalnonorService/getSMSnumbersResponse")>  _
-        Function getSMSnumbers(ByVal request As appControler.RalnonorService.getSMSnumbersRequest) As appControler.RalnonorService.getSMSnumbersResponse
+        Function getSMSnumbers(ByVal request As Global.appControler.RalnonorService.getSMSnumbersRequest) As Global.appControler.RalnonorService.getSMSnumbersResponse
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/getSMSnumbers", ReplyAction:="http://tempuri.org/IRalnonorService/getSMSnumbersResponse")>  _
-        Function getSMSnumbersAsync(ByVal request As appControler.RalnonorService.getSMSnumbersRequest) As System.Threading.Tasks.Task(Of appControler.RalnonorService.getSMSnumbersResponse)
+        Function getSMSnumbersAsync(ByVal request As Global.appControler.RalnonorService.getSMSnumbersRequest) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.getSMSnumbersResponse)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/CheckMySMSPanelStatus", ReplyAction:="http://tempuri.org/IRalnonorService/CheckMySMSPanelStatusResponse")>  _
-        Function CheckMySMSPanelStatus(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As appControler.RalnonorService.IRalnonorServiceSMSpanelStatus
+        Function CheckMySMSPanelStatus(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As Global.appControler.RalnonorService.IRalnonorServiceSMSpanelStatus
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/CheckMySMSPanelStatus", ReplyAction:="http://tempuri.org/IRalnonorService/CheckMySMSPanelStatusResponse")>  _
-        Function CheckMySMSPanelStatusAsync(ByVal SecurityProperty As appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of appControler.RalnonorService.IRalnonorServiceSMSpanelStatus)
+        Function CheckMySMSPanelStatusAsync(ByVal SecurityProperty As Global.appControler.RalnonorService.IRalnonorServiceAppSecurity) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.IRalnonorServiceSMSpanelStatus)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetListofUserApps", ReplyAction:="http://tempuri.org/IRalnonorService/GetListofUserAppsResponse")>  _
-        Function GetListofUserApps(ByVal request As appControler.RalnonorService.GetListofUserAppsRequest) As appControler.RalnonorService.GetListofUserAppsResponse
+        Function GetListofUserApps(ByVal request As Global.appControler.RalnonorService.GetListofUserAppsRequest) As Global.appControler.RalnonorService.GetListofUserAppsResponse
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/GetListofUserApps", ReplyAction:="http://tempuri.org/IRalnonorService/GetListofUserAppsResponse")>  _
-        Function GetListofUserAppsAsync(ByVal request As appControler.RalnonorService.GetListofUserAppsRequest) As System.Threading.Tasks.Task(Of appControler.RalnonorService.GetListofUserAppsResponse)
+        Function GetListofUserAppsAsync(ByVal request As Global.appControler.RalnonorService.GetListofUserAppsRequest) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.GetListofUserAppsResponse)
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/addApplication", ReplyAction:="http://tempuri.org/IRalnonorService/addApplicationResponse")>  _
-        Function addApplication(ByVal request As appControler.RalnonorService.addApplicationRequest) As appControler.RalnonorService.addApplicationResponse
+        Function addApplication(ByVal request As Global.appControler.RalnonorService.addApplicationRequest) As Global.appControler.RalnonorService.addApplicationResponse
         
         <System.ServiceModel.OperationContractAttribute(Action:="http://tempuri.org/IRalnonorService/addApplication", ReplyAction:="http://tempuri.org/IRalnonorService/addApplicationResponse")>  _
-        Function addApplicationAsync(ByVal request As appControler.RalnonorService.addApplicationRequest) As System.Threading.Tasks.Task(Of appControler.RalnonorService.addApplicationResponse)
+        Function addApplicationAsync(ByVal request As Global.appControler.RalnonorService.addApplicationRequest) As System.Threading.Tasks.Task(Of Global.appControler.RalnonorService.addApplicationResponse)
     End Interface
     
     ''' <summary>
