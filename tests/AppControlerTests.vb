@@ -1,6 +1,7 @@
 Public Class AppControlerTests
     <Fact>
     Public Sub WhenNoServiceAnswersTheWizardsGetTheirFailureValues()
+        StopStandIn()
         Dim app As New appControler
         Assert.Equal(appControler.Availablty.HardErorr, app.checkAvailablty("1234567812345678", "87654321", ""))
         Assert.Equal("1234567812345678", MainModule.AppSecurity.Serial1)

@@ -8,9 +8,9 @@ Public Class BackupTests
             data(i) = CByte(i Mod 7)
         Next
         File.WriteAllBytes(Path.Combine(dir, "data.mdb"), data)
-        Assert.True(MainModule.get_backup(Path.Combine(dir, "data.mdb"), Path.Combine(dir, "data.bak"), 77))
+        Assert.True(New appControler().get_backup(Path.Combine(dir, "data.mdb"), Path.Combine(dir, "data.bak"), 77))
         Assert.NotEqual(data, File.ReadAllBytes(Path.Combine(dir, "data.bak")))
-        Assert.True(MainModule.UseBackUp(Path.Combine(dir, "data.bak"), Path.Combine(dir, "restored.mdb"), 77))
+        Assert.True(New appControler().UseBackUp(Path.Combine(dir, "data.bak"), Path.Combine(dir, "restored.mdb"), 77))
         Assert.Equal(data, File.ReadAllBytes(Path.Combine(dir, "restored.mdb")))
     End Sub
 
@@ -19,8 +19,8 @@ Public Class BackupTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(dir)
         File.WriteAllBytes(Path.Combine(dir, "data.mdb"), {1, 2, 3})
-        Assert.False(MainModule.get_backup(Path.Combine(dir, "data.mdb"), Path.Combine(dir, "data.bak"), 0))
-        Assert.False(MainModule.get_backup(Path.Combine(dir, "data.mdb"), Path.Combine(dir, "data.bak"), 255))
+        Assert.False(New appControler().get_backup(Path.Combine(dir, "data.mdb"), Path.Combine(dir, "data.bak"), 0))
+        Assert.False(New appControler().get_backup(Path.Combine(dir, "data.mdb"), Path.Combine(dir, "data.bak"), 255))
         Assert.False(File.Exists(Path.Combine(dir, "data.bak")))
     End Sub
 End Class

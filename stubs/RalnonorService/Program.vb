@@ -1,0 +1,42 @@
+' Stand-in for the vendor's site and service host: a plain page at http://vendor-site.example/
+' (the internet check reads it) and the service at http://vendor-site.example/RalnonorService.svc.
+' /etc/hosts points vendor-site.example at this machine.
+Public Module Program
+    Private Host As ServiceHost
+    Private Site As Net.HttpListener
+
+    Public Sub Main()
+        Start()
+        Console.WriteLine("Ralnonor stand-in at http://vendor-site.example/RalnonorService.svc")
+        Threading.Thread.Sleep(Threading.Timeout.Infinite)
+    End Sub
+
+    Public Sub Start()
+        Site = New Net.HttpListener
+        Site.Prefixes.Add("http://*:80/")
+        Site.Start()
+        Site.BeginGetContext(AddressOf ShowPage, Site)
+        Host = New ServiceHost(New RalnonorService, New Uri("http://vendor-site.example/RalnonorService.svc"))
+        Host.AddServiceEndpoint(GetType(IRalnonorService), New BasicHttpBinding, "")
+        Host.Open()
+    End Sub
+
+    Public Sub [Stop]()
+        Host.Close()
+        Site.Close()
+    End Sub
+
+    Private Sub ShowPage(ByVal result As IAsyncResult)
+        Dim Listener As Net.HttpListener = CType(result.AsyncState, Net.HttpListener)
+        Try
+            Dim Context As Net.HttpListenerContext = Listener.EndGetContext(result)
+            Listener.BeginGetContext(AddressOf ShowPage, Listener)
+            Dim Page As Byte() = Text.Encoding.UTF8.GetBytes("<html><body>Ralnonor</body></html>")
+            Context.Response.ContentType = "text/html"
+            Context.Response.OutputStream.Write(Page, 0, Page.Length)
+            Context.Response.Close()
+        Catch ex As Exception
+            ' The listener was closed.
+        End Try
+    End Sub
+End Module
