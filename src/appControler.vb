@@ -24,32 +24,36 @@ Public Class appControler
     End Sub
 
     Public Function ShowRegistration(ByVal AppTitle As String, ByVal Abilities() As UserAbility, ByRef isTrial As Boolean) As Boolean
-        Dim frm As New frmRegistaration
-        frm.lblTitle.Text = AppTitle
-        frm.ApplicationAbilities = Abilities
-        frm.ShowDialog()
-        isTrial = frm.isTrial
-        Return frm.FinishRegistarition
+        Using frm As New frmRegistaration
+            frm.lblTitle.Text = AppTitle
+            frm.ApplicationAbilities = Abilities
+            frm.ShowDialog()
+            isTrial = frm.isTrial
+            Return frm.FinishRegistarition
+        End Using
     End Function
 
     Public Function ShowPezeshkyarRegistration(ByVal AppTitle As String, ByVal Abilities() As UserAbility, ByRef isTrial As Boolean) As Boolean
-        Dim frm As New frmRegistaration_Pezeshkyar
-        frm.lblTitle.Text = AppTitle
-        frm.ApplicationAbilities = Abilities
-        frm.ShowDialog()
-        isTrial = frm.isTrial
-        Return frm.FinishRegistarition
+        Using frm As New frmRegistaration_Pezeshkyar
+            frm.lblTitle.Text = AppTitle
+            frm.ApplicationAbilities = Abilities
+            frm.ShowDialog()
+            isTrial = frm.isTrial
+            Return frm.FinishRegistarition
+        End Using
     End Function
 
     Public Function ShowOfflineRegistration() As Boolean
-        Dim frm As New frmOfflineRegistertion
-        frm.ShowDialog()
-        Return frm.isRegisterd
+        Using frm As New frmOfflineRegistertion
+            frm.ShowDialog()
+            Return frm.isRegisterd
+        End Using
     End Function
 
     Public Sub ShowSupport()
-        Dim frm As New frmSupport
-        frm.ShowDialog()
+        Using frm As New frmSupport
+            frm.ShowDialog()
+        End Using
     End Sub
 
     Public Function get_backup(ByVal Address As String, ByVal outPut_Address As String, ByVal ChangePass As Byte) As Boolean
