@@ -2,28 +2,16 @@
 ' (the internet check reads it) and the service at http://vendor-site.example/RalnonorService.svc.
 ' /etc/hosts points vendor-site.example at this machine.
 Public Module Program
-    Private Host As ServiceHost
-    Private Site As Net.HttpListener
-
     Public Sub Main()
-        Start()
-        Console.WriteLine("Ralnonor stand-in at http://vendor-site.example/RalnonorService.svc")
-        Threading.Thread.Sleep(Threading.Timeout.Infinite)
-    End Sub
-
-    Public Sub Start()
-        Site = New Net.HttpListener
+        Dim Site As New Net.HttpListener
         Site.Prefixes.Add("http://*:80/")
         Site.Start()
         Site.BeginGetContext(AddressOf ShowPage, Site)
-        Host = New ServiceHost(New RalnonorService, New Uri("http://vendor-site.example/RalnonorService.svc"))
+        Dim Host As New ServiceHost(New RalnonorService, New Uri("http://vendor-site.example/RalnonorService.svc"))
         Host.AddServiceEndpoint(GetType(IRalnonorService), New BasicHttpBinding, "")
         Host.Open()
-    End Sub
-
-    Public Sub [Stop]()
-        Host.Close()
-        Site.Close()
+        Console.WriteLine("Ralnonor stand-in at http://vendor-site.example/RalnonorService.svc")
+        Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
 
     Private Sub ShowPage(ByVal result As IAsyncResult)

@@ -11,7 +11,7 @@ Public Class RalnonorService
         Departments.Columns.Add("Id", GetType(Integer))
         Departments.Columns.Add("DepartmentTitle", GetType(String))
         For Each line As String In IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "departments.txt"))
-            Departments.Rows.Add(CInt(line.Split(","c)(0)), line.Split(","c)(1))
+            Departments.Rows.Add(line.Split(","c))
         Next
         Dim Topics As DataTable = SupportInfo.Tables.Add("Topics")
         Topics.Columns.Add("Id", GetType(Integer))
