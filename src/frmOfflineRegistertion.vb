@@ -65,8 +65,8 @@ Public Class frmOfflineRegistertion
     End Sub
 
     Private Sub txtSerail1_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtSerail1.TextChanged
-        ' Removing the mask's dashes leaves 16 characters only when all four groups are filled.
-        If txtSerail1.Text.Replace("-", "").Length = 16 Then
+        ' Removing the mask's dashes and prompt characters leaves 16 characters only when all four groups are filled.
+        If txtSerail1.Text.Replace("-", "").Replace(txtSerail1.PromptChar, "").Length = 16 Then
             txtSerial2.Enabled = True
             txtSerial2.Focus()
         Else

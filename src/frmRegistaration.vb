@@ -522,7 +522,7 @@ Class frmRegistaration
         End If
     End Sub
     Private Sub txtSerail1_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtSerail1.TextChanged
-        If txtSerail1.Text.Replace("-", "").Length = 16 Then
+        If txtSerail1.Text.Replace("-", "").Replace(txtSerail1.PromptChar, "").Length = 16 Then
             txtSerial2.Enabled = True
             txtSerial2.Focus()
         Else

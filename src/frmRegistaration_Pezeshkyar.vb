@@ -541,7 +541,7 @@ Friend Class frmRegistaration_Pezeshkyar
     End Sub
 
     Private Sub txtSerail1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtSerail1.TextChanged
-        If txtSerail1.Text.Replace("-", "").Length = 16 Then
+        If txtSerail1.Text.Replace("-", "").Replace(txtSerail1.PromptChar, "").Length = 16 Then
             Me.txtSerial2.Enabled = True
             Me.txtSerial2.Focus()
         Else

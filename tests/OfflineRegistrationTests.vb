@@ -2,8 +2,10 @@ Public Class OfflineRegistrationTests
     <Fact>
     Public Sub OfflineEntryShowsTheSmsTextAndRefusesAWrongCode()
         StartScreens()
-        Dim sms As String = "", codeLeft As String = Nothing
+        Dim sms As String = "", codeLeft As String = Nothing, codeOff As Boolean
         WhenShown(Of frmOfflineRegistertion)(Sub(frm)
+                                                 frm.txtSerail1.Text = "123456781234567"
+                                                 codeOff = Not frm.txtSerial2.Enabled
                                                  frm.txtSerail1.Text = "1234567812345678"
                                                  frm.txtSerial2.Text = "87654321"
                                                  frm.btnNext.PerformClick()
@@ -15,6 +17,7 @@ Public Class OfflineRegistrationTests
         Dim app As New appControler("user", "pass", "")
         Assert.False(app.ShowOfflineRegistration())
         Check()
+        Assert.True(codeOff)
         Assert.Equal(app.MakeFakeSerial("1234-5678-1234-5678", "87654321") & "." & clsComputerInfo.GetMySystemSerial("1234567812345678", "87654321"), sms)
         Assert.Equal("", codeLeft)
         Assert.Contains("کد فعال سازی معتبر نمی باشد.", Messages)

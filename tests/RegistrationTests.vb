@@ -11,13 +11,14 @@ Public Class RegistrationTests
     Public Sub RegistrationEntryChecksTheSerialsAndShowsTheRefusal()
         StartStandIn()
         StartScreens()
-        Dim title As String = "", nextOff As Boolean, status As String = ""
+        Dim title As String = "", nextOff, codeOff As Boolean, status As String = ""
         WhenShown(Of frmRegistaration)(Sub(frm)
                                            title = frm.lblTitle.Text
                                            WaitFor(Function() frm.btnNext.Enabled)
                                            frm.btnNext.PerformClick()
                                            frm.txtSerail1.Text = "123456781234567"
                                            nextOff = Not frm.btnNext.Enabled
+                                           codeOff = Not frm.txtSerial2.Enabled
                                            frm.txtSerail1.Text = "1234567812345678"
                                            frm.txtSerial2.Text = "87654321"
                                            frm.btnNext.PerformClick()
@@ -30,6 +31,7 @@ Public Class RegistrationTests
         Assert.False(finished)
         Assert.Equal("حسابداری", title)
         Assert.True(nextOff)
+        Assert.True(codeOff)
         Assert.Equal("سریال و کد وارد شده معتبر نمی‌باشد...", status)
         Assert.Equal("user", MainModule.AppSecurity.ApplicationUsername)
         Assert.Equal("1234567812345678", MainModule.AppSecurity.Serial1)
