@@ -172,6 +172,7 @@ Friend Class frmSupport
                 MessagesDV.Table = DS.Tables(2)
 
                 dgvTopics.DataSource = TopicsDV
+                cmbDepartment.DataSource = Nothing
                 cmbDepartment.DataSource = DepartmentsDV
 
                 cmbDepartment.DisplayMember = "DepartmentTitle"

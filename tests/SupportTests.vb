@@ -10,7 +10,7 @@ Public Class SupportTests
         StartStandIn()
         StartScreens()
         Dim departments, topics, found, notFound, count, boxes, afterDelete As Integer
-        Dim opened As String = "", deleted As Boolean
+        Dim opened As String = "", second As String = "", deleted As Boolean
         WhenShown(Of frmSupport)(Sub(frm)
                                      departments = frm.cmbDepartment.Items.Count
                                      topics = frm.dgvTopics.Rows.Count
@@ -38,6 +38,11 @@ Public Class SupportTests
                                      deleted = ralnonor.DeleteTopic(MainModule.AppSecurity, id)
                                      frm.btnRefresh.PerformClick()
                                      afterDelete = frm.dgvTopics.Rows.Count
+                                     Raise(frm.btnNewTopic, "OnClick", EventArgs.Empty)
+                                     frm.txtTopicTitle.Text = "نصب دوباره"
+                                     frm.txtNewTopicMessage.Text = "برنامه را دوباره نصب کردم."
+                                     frm.btnMakeTopic.PerformClick()
+                                     second = String.Join("|", frm.dgvTopics.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells("ConversationTitle").Value))
                                  End Sub)
         Call New appControler().ShowSupport()
         Check()
@@ -50,6 +55,7 @@ Public Class SupportTests
         Assert.Equal(2, boxes)
         Assert.True(deleted)
         Assert.Equal(0, afterDelete)
+        Assert.Equal("نصب دوباره", second)
         Assert.Empty(Messages)
     End Sub
 End Class
