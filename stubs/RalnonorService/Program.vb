@@ -1,15 +1,15 @@
 ' Stand-in for the vendor's site and service host: a plain page at http://vendor-site.example/
 ' (the internet check reads it) and the service at http://vendor-site.example/RalnonorService.svc.
-' /etc/hosts points vendor-site.example at this machine.
+' /etc/hosts points vendor-site.example at this machine. The page answers once the service is open.
 Public Module Program
     Public Sub Main()
+        Dim Host As New ServiceHost(New RalnonorService, New Uri("http://vendor-site.example/RalnonorService.svc"))
+        Host.AddServiceEndpoint(GetType(IRalnonorService), New BasicHttpBinding, "")
+        Host.Open()
         Dim Site As New Net.HttpListener
         Site.Prefixes.Add("http://*:80/")
         Site.Start()
         Site.BeginGetContext(AddressOf ShowPage, Site)
-        Dim Host As New ServiceHost(New RalnonorService, New Uri("http://vendor-site.example/RalnonorService.svc"))
-        Host.AddServiceEndpoint(GetType(IRalnonorService), New BasicHttpBinding, "")
-        Host.Open()
         Console.WriteLine("Ralnonor stand-in at http://vendor-site.example/RalnonorService.svc")
         Threading.Thread.Sleep(Threading.Timeout.Infinite)
     End Sub
