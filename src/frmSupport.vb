@@ -252,11 +252,15 @@ Friend Class frmSupport
             txtNewTopicMessage.Focus()
             Exit Sub
         End If
+        If cmbDepartment.SelectedIndex = -1 Then
+            MsgBox("لطفاً دپارتمان پشتیبانی را مشخص نمایید.")
+            cmbDepartment.Focus()
+            Exit Sub
+        End If
 
         Dim newTopic As New RalnonorService.IRalnonorServiceTopic
         ' SelectedIndex is used as a row index into DepartmentsDV. This relies on the combo being
-        ' bound to that same view in the same order. With an empty department list the index is
-        ' -1.
+        ' bound to that same view in the same order.
         newTopic.DepartmentId = DepartmentsDV(cmbDepartment.SelectedIndex)("Id").ToString
         newTopic.Name = txtTopicTitle.Text
         newTopic.Message = txtNewTopicMessage.Text
@@ -375,7 +379,11 @@ Friend Class frmSupport
         End If
     End Sub
     Private Sub showMessages(topicId As String)
-        ' Removes the boxes of the previously shown topic before building new ones from the top.
+        ' Removes and disposes the boxes of the previously shown topic before building new ones
+        ' from the top.
+        For Each c As Control In pnlMessages.Controls.Cast(Of Control).ToArray()
+            c.Dispose()
+        Next
         pnlMessages.Controls.Clear()
         ' Narrows TopicsDV to the one topic so row 0 is that topic. The old filter is put back
         ' only at the end of this method, so an exception before then leaves the grid showing just

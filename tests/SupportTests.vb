@@ -58,4 +58,18 @@ Public Class SupportTests
         Assert.Equal("نصب دوباره", second)
         Assert.Empty(Messages)
     End Sub
+
+    <Fact>
+    Public Sub NewTopicAsksForADepartmentWhenNoneIsLoaded()
+        StartScreens()
+        WhenShown(Of frmSupport)(Sub(frm)
+                                     Raise(frm.btnNewTopic, "OnClick", EventArgs.Empty)
+                                     frm.txtTopicTitle.Text = "خطای چاپ فاکتور"
+                                     frm.txtNewTopicMessage.Text = "فاکتور چاپ نمی‌شود."
+                                     frm.btnMakeTopic.PerformClick()
+                                 End Sub)
+        Call New appControler().ShowSupport()
+        Check()
+        Assert.Equal("لطفاً دپارتمان پشتیبانی را مشخص نمایید.", Messages.Last())
+    End Sub
 End Class
