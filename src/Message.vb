@@ -12,7 +12,7 @@ Public Class Message
                     Exit For
                 End If
             Next
-            Return Body.Length \ mpc + 1
+            Return (Body.Length - 1) \ mpc + 1
         End Get
     End Property
     ReadOnly Property TotalCount As Double

@@ -1,12 +1,12 @@
 Public Class DataTypesTests
     <Fact>
     Public Sub BodyCountTakes160PerPartAnd64OnceACharacterTakesMoreThanOneByte()
-        Dim m As New Message With {.Body = New String("a"c, 160)}
+        Dim m As New Message With {.Body = New String("a"c, 161)}
         m.Recivers.Add(New MessageReciver)
         m.Recivers.Add(New MessageReciver)
         Assert.Equal(2, m.BodyCount)
         Assert.Equal(4.0, m.TotalCount)
-        m.Body = New String("a"c, 63) & "س"
+        m.Body = New String("a"c, 64) & "س"
         Assert.Equal(2, m.BodyCount)
     End Sub
 
