@@ -7,10 +7,11 @@ Class ZipUtility
         End Using
     End Sub
     Public Sub DecompressFile(ByVal sourceFile As String, ByVal destinationFile As String)
-        Using source As FileStream = File.OpenRead(sourceFile), target As FileStream = File.Create(destinationFile)
+        Using source As FileStream = File.OpenRead(sourceFile), target As New MemoryStream
             Using zip As New GZipStream(source, CompressionMode.Decompress)
                 zip.CopyTo(target)
             End Using
+            File.WriteAllBytes(destinationFile, target.ToArray())
         End Using
     End Sub
 End Class

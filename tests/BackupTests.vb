@@ -12,6 +12,8 @@ Public Class BackupTests
         Assert.NotEqual(data, File.ReadAllBytes(Path.Combine(dir, "data.bak")))
         Assert.True(New appControler().UseBackUp(Path.Combine(dir, "data.bak"), Path.Combine(dir, "restored.mdb"), 77))
         Assert.Equal(data, File.ReadAllBytes(Path.Combine(dir, "restored.mdb")))
+        Assert.False(New appControler().UseBackUp(Path.Combine(dir, "data.bak"), Path.Combine(dir, "restored.mdb"), 78))
+        Assert.Equal(data, File.ReadAllBytes(Path.Combine(dir, "restored.mdb")))
     End Sub
 
     <Fact>
