@@ -1,5 +1,5 @@
 ' Stand-in for the vendor's Ralnonor service: the operations of its contract that appControler
-' calls, with the Action strings of src/RalnonorService/Reference.3.vb.
+' calls, with the Action strings of src/RalnonorService/IRalnonorService.vb.
 <ServiceContract(Name:="IRalnonorService", [Namespace]:="http://tempuri.org/")>
 Public Interface IRalnonorService
     <OperationContract(Action:="http://tempuri.org/IRalnonorService/CheckAvaliblty", ReplyAction:="http://tempuri.org/IRalnonorService/CheckAvalibltyResponse")>
