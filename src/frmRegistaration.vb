@@ -503,7 +503,6 @@ Class frmRegistaration
                     MsgBox("نرم افزار شما به طور کامل ثبت شده است؛ اکنون میتوانید از نرم افزار لذت ببرید.", vbQuestion)
                     isRegisterd = True
                     DoFirstLoad()
-                    Exit Select
                 Case "6"
                     lblPasswordStatus.Text = "ثبت کاربر با خطا همراه بود!" & vbCr & "لطفاً بعداً تلاش نمایید..."
 

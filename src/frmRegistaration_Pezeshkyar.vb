@@ -397,7 +397,6 @@ Friend Class frmRegistaration_Pezeshkyar
                 setTitle(lblCheckAvailabltyTitle, lblWelcomeTitle)
                 CurrentPage = 1
                 Me.txtSerail1.Focus()
-                Exit Select
             Case 1
                 lblAvailabltyStatus.Text = "در حال بررسی..." & ControlChars.Cr & "لطفاً صبور باشید..."
                 lblAvailabltyStatus.Visible = True
@@ -407,7 +406,6 @@ Friend Class frmRegistaration_Pezeshkyar
                 btnNext.Enabled = False
                 Dim thread As New Threading.Thread(AddressOf checkAvalaiblty)
                 thread.Start()
-                Exit Select
             Case 2
                 lblGetPropertyStatus.Text = "در حال بررسی..." & ControlChars.Cr & "لطفاً صبور باشید..."
                 lblGetPropertyStatus.Visible = True
@@ -417,7 +415,6 @@ Friend Class frmRegistaration_Pezeshkyar
                 btnNext.Enabled = False
                 Dim thread As New Threading.Thread(AddressOf RegisterMyInfo)
                 thread.Start()
-                Exit Select
             Case 3
                 lblVerifyStatus.Text = "در حال بررسی..." & ControlChars.Cr & "لطفاً صبور باشید..."
                 lblVerifyStatus.Visible = True
@@ -433,7 +430,6 @@ Friend Class frmRegistaration_Pezeshkyar
                 If appType = appControler.Availablty.ChangeSystem Then txtSystemName.Text = cmbSystemName.Text
                 Dim thread As New Threading.Thread(AddressOf checkVerifyCode)
                 thread.Start()
-                Exit Select
             Case 4
                 lblPasswordStatus.Text = "در حال بررسی..." & ControlChars.Cr & "لطفاً صبور باشید..."
                 lblPasswordStatus.Visible = True
@@ -442,7 +438,6 @@ Friend Class frmRegistaration_Pezeshkyar
                 pnlPassword.Enabled = False
                 Dim thread As New Threading.Thread(AddressOf CheckPassword)
                 thread.Start()
-                Exit Select
         End Select
     End Sub
 
@@ -500,30 +495,24 @@ Friend Class frmRegistaration_Pezeshkyar
                     lblPasswordStatus.Text = "کلمه عبور را به درستی وارد نمایید."
                     txtPassword.Focus()
                     txtPassword.SelectAll()
-                    Exit Select
                 Case "2"
                     lblPasswordStatus.Text = "Email را به درستی وارد نمایید."
                     txtPasswordEmail.Focus()
                     txtPasswordEmail.SelectAll()
-                    Exit Select
                 Case "3"
                     lblPasswordStatus.Text = "نام کاربری را به درستی وارد نمایید."
                     txtUsername.Focus()
                     txtUsername.SelectAll()
-                    Exit Select
                 Case "4"
                     lblPasswordStatus.Text = "تلفن همراه را به درستی وارد نمایید."
                     txtPasswordMobile.Focus()
                     txtPasswordMobile.SelectAll()
-                    Exit Select
                 Case "5"
                     MsgBox("نرم افزار شما به طور کامل ثبت شده است؛ اکنون میتوانید از نرم افزار لذت ببرید.", MsgBoxStyle.Question)
                     Me.isRegisterd = True
                     DoFirstLoad()
-                    Exit Select
                 Case "6"
                     lblPasswordStatus.Text = "ثبت کاربر با خطا همراه بود!" & ControlChars.Cr & "لطفاً بعداً تلاش نمایید..."
-                    Exit Select
             End Select
             imgPasswordStatus.Image = My.Resources.error48
             pnlPassword.Enabled = True
