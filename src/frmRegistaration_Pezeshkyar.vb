@@ -460,7 +460,6 @@ Friend Class frmRegistaration_Pezeshkyar
             admin.Password = txtPassword.Text.GetHashCode.ToString
             admin.Email = txtPasswordEmail.Text
             admin.Mobile = txtPasswordMobile.Text
-            admin.Abilities = New List(Of UserAbility)
             admin.Abilities = (From p In ApplicationAbilities Select New UserAbility() With {.Id = p.Id, .Value = True}).ToList
 
             If GetMonshi Then
