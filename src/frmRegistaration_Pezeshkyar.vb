@@ -594,7 +594,7 @@ Friend Class frmRegistaration_Pezeshkyar
     End Sub
 
     Private Sub NumberText_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPasswordMobile.KeyPress, txtMobile.KeyPress
-        If e.KeyChar = Chr(13) Then SendKeys.Send("{Tab}")
+        If e.KeyChar = vbCr Then SendKeys.Send("{Tab}")
         If Not IsNumeric(e.KeyChar) And Not e.KeyChar = Convert.ToChar(Keys.Back) _
         And Not e.KeyChar = Convert.ToChar(Keys.Delete) Then
             e.Handled = True
