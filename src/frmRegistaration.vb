@@ -236,15 +236,15 @@ Class frmRegistaration
         End If
     End Sub
     Private Sub RegisterMyInfo()
-        Dim SendinfoString As RalnonorService.IRalnonorServicePeople
-        SendinfoString.Firstname = txtFName.Text
-        SendinfoString.Lastname = txtLName.Text
-        SendinfoString.Email = txtEmail.Text
-        SendinfoString.Mobile = txtMobile.Text.Replace("-", "")
-        SendinfoString.Phone = txtPhone.Text.Replace("-", "")
-        SendinfoString.NatCode = txtnatCode.Text
+        Dim info As RalnonorService.IRalnonorServicePeople
+        info.Firstname = txtFName.Text
+        info.Lastname = txtLName.Text
+        info.Email = txtEmail.Text
+        info.Mobile = txtMobile.Text.Replace("-", "")
+        info.Phone = txtPhone.Text.Replace("-", "")
+        info.NatCode = txtnatCode.Text
 
-        DoRegisterMe(app.RegisterMe(SendinfoString))
+        DoRegisterMe(app.RegisterMe(info))
     End Sub
     Private Sub DoRegisterMe(answer As IRalnonorServicePepoleRegistrationAnswer)
         If btnNext.InvokeRequired Then
