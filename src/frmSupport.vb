@@ -395,7 +395,7 @@ Friend Class frmSupport
 
         AvilibleHeight = 10
 
-        Dim a0 As Date = CDate(TopicsDV(0)("StartDate"))
+        Dim messageDate As Date = CDate(TopicsDV(0)("StartDate"))
         Dim topicGB As New GroupBox
         Dim topicLbl As New Label
 
@@ -410,7 +410,7 @@ Friend Class frmSupport
 
         With topicGB
             .RightToLeft = Windows.Forms.RightToLeft.Yes
-            .Text = jc.GetYear(a0) & "\" & jc.GetMonth(a0) & "\" & jc.GetDayOfMonth(a0) & " , " & a0.Hour & ":" & a0.Minute & ":" & a0.Second
+            .Text = jc.GetYear(messageDate) & "\" & jc.GetMonth(messageDate) & "\" & jc.GetDayOfMonth(messageDate) & " , " & messageDate.Hour & ":" & messageDate.Minute & ":" & messageDate.Second
             .ForeColor = AppColor
             .Top = AvilibleHeight
             .Width = pnlMessages.Width - 100
@@ -425,7 +425,7 @@ Friend Class frmSupport
         ' This filter stays set after the method returns. The next call replaces it.
         MessagesDV.RowFilter = "ConversationId=" & topicId
         For i = 0 To MessagesDV.Count - 1
-            a0 = CDate(MessagesDV(i)("MessageDateTime"))
+            messageDate = CDate(MessagesDV(i)("MessageDateTime"))
             ' Rows with MessageType True are drawn at Left 20 in RoyalBlue, left to right. All
             ' other rows are drawn at Left 80 in AppColor, in the same style as the topic's
             ' opening message.
@@ -447,7 +447,7 @@ Friend Class frmSupport
                     .ForeColor = Color.RoyalBlue
                     .Width = pnlMessages.Width - 100
                     .Left = 20
-                    .Text = jc.GetYear(a0) & "\" & jc.GetMonth(a0) & "\" & jc.GetDayOfMonth(a0) & " , " & a0.Hour & ":" & a0.Minute & ":" & a0.Second
+                    .Text = jc.GetYear(messageDate) & "\" & jc.GetMonth(messageDate) & "\" & jc.GetDayOfMonth(messageDate) & " , " & messageDate.Hour & ":" & messageDate.Minute & ":" & messageDate.Second
                     .Controls.Add(Lbl)
                     .Height = 40 + Lbl.Height
                     .Top = AvilibleHeight
@@ -471,13 +471,13 @@ Friend Class frmSupport
 
                 With GB
                     .RightToLeft = Windows.Forms.RightToLeft.Yes
-                    .Text = jc.GetYear(a0) & "\" & jc.GetMonth(a0) & "\" & jc.GetDayOfMonth(a0) & " , " & a0.Hour & ":" & a0.Minute & ":" & a0.Second
+                    .Text = jc.GetYear(messageDate) & "\" & jc.GetMonth(messageDate) & "\" & jc.GetDayOfMonth(messageDate) & " , " & messageDate.Hour & ":" & messageDate.Minute & ":" & messageDate.Second
                     .ForeColor = AppColor
                     .Top = AvilibleHeight
                     .Width = pnlMessages.Width - 100
                     .Left = 80
                     .Controls.Add(Lbl)
-                    .Text = jc.GetYear(a0) & "\" & jc.GetMonth(a0) & "\" & jc.GetDayOfMonth(a0) & " , " & a0.Hour & ":" & a0.Minute & ":" & a0.Second
+                    .Text = jc.GetYear(messageDate) & "\" & jc.GetMonth(messageDate) & "\" & jc.GetDayOfMonth(messageDate) & " , " & messageDate.Hour & ":" & messageDate.Minute & ":" & messageDate.Second
                     .Height = 40 + Lbl.Height
                     .Top = AvilibleHeight
                     AvilibleHeight += .Height + 10
