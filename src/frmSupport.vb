@@ -464,7 +464,6 @@ Friend Class frmSupport
                     .AutoSize = True
                     .MinimumSize = New Size(pnlMessages.Width - 110, 0)
                     .RightToLeft = Windows.Forms.RightToLeft.Yes
-                    .Text = TopicsDV(0)("TopicMessage")
                     .ForeColor = Color.DimGray
                     .Text = MessagesDV(i)("Message")
                 End With
@@ -477,9 +476,7 @@ Friend Class frmSupport
                     .Width = pnlMessages.Width - 100
                     .Left = 80
                     .Controls.Add(Lbl)
-                    .Text = jc.GetYear(messageDate) & "\" & jc.GetMonth(messageDate) & "\" & jc.GetDayOfMonth(messageDate) & " , " & messageDate.Hour & ":" & messageDate.Minute & ":" & messageDate.Second
                     .Height = 40 + Lbl.Height
-                    .Top = AvilibleHeight
                     AvilibleHeight += .Height + 10
                     pnlMessages.Controls.Add(GB)
                 End With
